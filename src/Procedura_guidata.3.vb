@@ -12,6 +12,18 @@ Partial Public Class Procedura_guidata
     Dim tmp_numOutSup As Double
     Dim tmp_numOutFault As Double
 
+    Dim cult As String 'cultura della lingua scelta, letta dal file ini in Sub New
+    Dim fw As Integer 'registro 29 letto alla connessione, poi rilascio firmware (registro 61)
+    Dim oldAM As Integer 'ultima modalita' di test scritta nel registro 1
+    Dim oldRele As Integer 'ultimo stato del rele' di test scritto nel registro 1
+
+    'ricerca automatica: porte da provare, indice della porta in prova e parametri di linea
+    Dim ricautComs() As String
+    Dim ricautIndCom As Integer
+    Dim ricautAddr As Integer
+    Dim ricautBaud As Integer
+    Dim ricautParity As Integer
+
 #End Region
 
     Friend WithEvents numNTCB As System.Windows.Forms.NumericUpDown

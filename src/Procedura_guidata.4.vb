@@ -458,19 +458,19 @@ Partial Public Class Procedura_guidata
         setOffline(True)
     End Sub
 
-    Private Sub btnOfflineZ109UI2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnOfflineZ109UI2_Click(sender As System.Object, e As System.EventArgs) Handles btnOfflineZ109UI2.Click
         tipo = tipoZ109.Z109UI2
         setInputCombo()
         setOffline(True)
     End Sub
 
-    Private Sub btnOfflineZ109PT2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnOfflineZ109PT2_Click(sender As System.Object, e As System.EventArgs) Handles btnOfflineZ109PT2.Click
         tipo = tipoZ109.Z109PT2
         setInputCombo()
         setOffline(True)
     End Sub
 
-    Private Sub btnOfflineZ109TC2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnOfflineZ109TC2_Click(sender As System.Object, e As System.EventArgs) Handles btnOfflineZ109TC2.Click
         tipo = tipoZ109.Z109TC2
         setInputCombo()
         setOffline(True)
@@ -803,7 +803,7 @@ Partial Public Class Procedura_guidata
             End If
             pBarReading.Value = 80
 
-            Dim val() As Byte
+            Dim val() As Integer
             ReDim val(-1)
 
             ' Register 1 is written only when the mode or relay choice has changed since the last

@@ -63,6 +63,11 @@ Partial Class Procedura_guidata
     Friend WithEvents picSW1_2 As System.Windows.Forms.PictureBox
     Friend WithEvents picSW1_1 As System.Windows.Forms.PictureBox
     Friend WithEvents picSW1_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents gbSW3 As EasyZ109.DratefenGroupBox
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents btnReport As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents labelSwitchAddr4 As System.Windows.Forms.Label
     Friend WithEvents labelSwitchAddr1 As System.Windows.Forms.Label
     Friend WithEvents labelSwitchAddr3 As System.Windows.Forms.Label

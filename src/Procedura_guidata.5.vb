@@ -15,7 +15,7 @@ Partial Public Class Procedura_guidata
     ''' images and shows them modally in frmReport. Captions are read from the labels, so the report
     ''' uses whatever language and text the form shows.
     ''' </summary>
-    Private Sub btnReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReport.Click
 
         Dim ds As New dsReport
         ' The row takes the schema of table 0 but is never added to that table. It is handed
@@ -180,7 +180,7 @@ Partial Public Class Procedura_guidata
     ''' <summary>
     ''' tipo is set before the other calls, and the report title and the SW3 images depend on it.
     ''' </summary>
-    Private Sub btnOfflineZ109REG1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnOfflineZ109REG1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOfflineZ109REG1.Click
         tipo = tipoZ109.Z109REG1
         setInputCombo()
         setOffline(True)
@@ -189,7 +189,7 @@ Partial Public Class Procedura_guidata
     ''' <summary>
     ''' Same steps as the Z109REG1 button, for the Z109REGBP model.
     ''' </summary>
-    Private Sub btnOfflineZ109REGBP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnOfflineZ109REGBP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOfflineZ109REGBP.Click
         tipo = tipoZ109.Z109REGBP
         setInputCombo()
         setOffline(True)
@@ -200,7 +200,7 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
-
+        showHelp()
     End Sub
 
     Private Sub numAllarme_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numAllarme.ValueChanged

@@ -45,6 +45,8 @@ Partial Class Procedura_guidata
     Friend WithEvents lblOutInizioScala As System.Windows.Forms.Label
     Friend WithEvents cmbOutLin As System.Windows.Forms.ComboBox
     Friend WithEvents lblOutlin As System.Windows.Forms.Label
+    Friend WithEvents LabelSelezionaOutREGBP As System.Windows.Forms.Label
+    Friend WithEvents LabelAvvisoUscita As System.Windows.Forms.Label
     Friend WithEvents Label154 As System.Windows.Forms.Label
     Friend WithEvents Label163 As System.Windows.Forms.Label
     Friend WithEvents nudOutFineScala As System.Windows.Forms.NumericUpDown

@@ -71,6 +71,15 @@ Partial Class Procedura_guidata
     Friend WithEvents Label79 As System.Windows.Forms.Label
     Friend WithEvents Label75 As System.Windows.Forms.Label
     Friend WithEvents btnOfflineZ109REG2 As System.Windows.Forms.Button
+    Friend WithEvents btnOfflineZ109UI2 As System.Windows.Forms.Button
+    Friend WithEvents btnOfflineZ109PT2 As System.Windows.Forms.Button
+    Friend WithEvents btnOfflineZ109TC2 As System.Windows.Forms.Button
+    Friend WithEvents btnOfflineZ109REG1 As System.Windows.Forms.Button
+    Friend WithEvents btnOfflineZ109REGBP As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label84 As System.Windows.Forms.Label
     Friend WithEvents Label83 As System.Windows.Forms.Label
     Friend WithEvents Label82 As System.Windows.Forms.Label
 End Class
