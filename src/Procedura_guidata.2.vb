@@ -523,7 +523,7 @@ Partial Public Class Procedura_guidata
     Private Sub loadCfgFromFile(ByVal f As String)
 
         decodeCmb(cmbInput, clsINI.INI_LEGGI(f, sezInput, KeyInputType, ""))
-        decodeCmb(cmbOutTipo, clsINI.INI_LEGGI(f, sezInput, KeyOutputType, ""))
+        decodeCmb(cmbOutTipo, clsINI.INI_LEGGI(f, sezAlarm, KeyOutputType, ""))
         nudInizioScalaIngresso1.Value = clsINI.INI_LEGGI(f, sezInput, KeyInputScaleBegin, "")
         nudFineScalaIngresso1.Value = clsINI.INI_LEGGI(f, sezInput, KeyInputScaleEnd, "")
         decodeCmb(cmbFili, clsINI.INI_LEGGI(f, sezInput, KeyInputTypeMeas, ""))
