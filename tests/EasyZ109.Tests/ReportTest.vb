@@ -20,13 +20,9 @@ Public Class ReportTest
 
     ''' <summary>
     ''' Offline, nuova configurazione del modello con l'ingresso scelto e ogni combo a una voce,
-    ''' poi Avanti fino alla pagina dei dip-switch. Le didascalie usate qui hanno per testo il
-    ''' proprio nome.
+    ''' poi Avanti fino alla pagina dei dip-switch.
     ''' </summary>
     Sub Configura(ByVal modello As String, ByVal ingresso As Integer)
-        For Each nome As String In {"Label67", "Label198", "lblFili", "LabelNTCR25", "LabelNTCB", "Label7", "lblOutlin", "Label64", "Label72"}
-            CType(Campo(f, nome), Label).Text = nome
-        Next
         Clic(f, "Button2_Click")
         Clic(f, "btnOffline_Click")
         Clic(f, "btnOffline" & modello & "_Click")
