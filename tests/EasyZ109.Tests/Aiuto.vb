@@ -34,21 +34,12 @@ Friend Module Aiuto
     End Sub
 
     ''' <summary>
-    ''' Esegue azione; ogni frmVisualizzaMessaggio che si apre intanto è chiuso con risposta e il
-    ''' suo testo è restituito, nell'ordine.
+    ''' Esegue azione con un timer che intanto chiama controlla ogni 50 ms: così si risponde ai
+    ''' dialoghi modali che azione apre.
     ''' </summary>
-    Function Messaggi(ByVal azione As Action, Optional ByVal risposta As DialogResult = DialogResult.OK) As List(Of String)
-        Dim testi As New List(Of String)
+    Sub ConTimer(ByVal azione As Action, ByVal controlla As Action)
         Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms
-                                   If TypeOf f Is EasyZ109.frmVisualizzaMessaggio AndAlso f.Visible Then
-                                       testi.Add(f.Controls("lblMessaggio").Text)
-                                       f.DialogResult = risposta
-                                       Exit For
-                                   End If
-                               Next
-                           End Sub
+        AddHandler t.Tick, Sub() controlla()
         t.Start()
         Try
             azione()
@@ -56,6 +47,23 @@ Friend Module Aiuto
             t.Stop()
             t.Dispose()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Esegue azione; ogni frmVisualizzaMessaggio che si apre intanto è chiuso con risposta e il
+    ''' suo testo è restituito, nell'ordine.
+    ''' </summary>
+    Function Messaggi(ByVal azione As Action, Optional ByVal risposta As DialogResult = DialogResult.OK) As List(Of String)
+        Dim testi As New List(Of String)
+        ConTimer(azione, Sub()
+                             For Each f As Form In Application.OpenForms
+                                 If TypeOf f Is EasyZ109.frmVisualizzaMessaggio AndAlso f.Visible Then
+                                     testi.Add(f.Controls("lblMessaggio").Text)
+                                     f.DialogResult = risposta
+                                     Exit For
+                                 End If
+                             Next
+                         End Sub)
         Return testi
     End Function
 

@@ -28,28 +28,14 @@ Public Class ConfigurazioneTest
     ''' Esegue azione rispondendo alla finestra di scelta file con percorso (pulsante Salva/Apri).
     ''' </summary>
     Shared Sub ConFile(ByVal percorso As String, ByVal azione As Action)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each d As Form In Application.OpenForms
-                                   If d.GetType().Name = "DialogForm" AndAlso d.Visible Then
-                                       t.Stop()
-                                       For Each c As Control In d.Controls
-                                           If TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then c.Text = percorso
-                                       Next
-                                       For Each c As Control In d.Controls
-                                           If TypeOf c Is Button AndAlso (c.Text = "Save" Or c.Text = "Open") Then CType(c, Button).PerformClick()
-                                       Next
-                                       Exit For
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            azione()
-        Finally
-            t.Stop()
-            t.Dispose()
-        End Try
+        Dim fatto As Boolean = False
+        ConTimer(azione, Sub()
+                             Dim d As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = "DialogForm" AndAlso x.Visible)
+                             If d Is Nothing Or fatto Then Exit Sub
+                             fatto = True
+                             d.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = percorso
+                             CType(d.AcceptButton, Button).PerformClick()
+                         End Sub)
     End Sub
 
     Function Nud(ByVal nome As String) As NumericUpDown

@@ -46,38 +46,32 @@ Public Class ReportTest
         Dim r As EasyZ109.frmReport = Nothing
         Dim passo As Integer = 0
         Dim fine As Date = Now.AddSeconds(20)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               Dim aperti As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList()
-                               Dim vista As EasyZ109.frmReport = aperti.OfType(Of EasyZ109.frmReport).FirstOrDefault()
-                               If vista IsNot Nothing Then r = vista
-                               Dim dialogo As Form = aperti.Find(Function(x) x IsNot f AndAlso x IsNot vista)
-                               If Now > fine Then
-                                   ' Il report non ha fatto il suo lavoro: si chiude tutto, il test fallisce.
-                                   aperti.ForEach(Sub(x) If x IsNot f Then x.Hide())
-                               ElseIf dialogo IsNot Nothing AndAlso dialogo.Text = EasyZ109.My.Resources.SelPDFSaveFile Then
-                                   dialogo.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = nome
-                                   CType(dialogo.AcceptButton, Button).PerformClick()
-                               ElseIf dialogo IsNot Nothing Then
-                                   ' Il dialogo di stampa: nessuna stampante qui, si annulla.
-                                   dialogo.Close()
-                                   passo = 3
-                               ElseIf vista IsNot Nothing AndAlso passo = 0 Then
-                                   passo = 1
-                                   r.BeginInvoke(Sub() Clic(r, "btnPDF_Click"))
-                               ElseIf vista IsNot Nothing AndAlso passo = 1 AndAlso IO.File.Exists(nome) Then
-                                   passo = 2
-                                   r.BeginInvoke(Sub() Clic(r, "btnPrint_Click"))
-                               ElseIf vista IsNot Nothing AndAlso passo = 3 Then
-                                   Clic(r, "btnOk_Click")
-                               End If
-                           End Sub
-        t.Start()
-        Try
-            Clic(f, "btnReport_Click")
-        Finally
-            t.Dispose()
-        End Try
+        ConTimer(Sub() Clic(f, "btnReport_Click"),
+                 Sub()
+                     Dim aperti As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList()
+                     Dim vista As EasyZ109.frmReport = aperti.OfType(Of EasyZ109.frmReport).FirstOrDefault()
+                     If vista IsNot Nothing Then r = vista
+                     Dim dialogo As Form = aperti.Find(Function(x) x IsNot f AndAlso x IsNot vista)
+                     If Now > fine Then
+                         ' Il report non ha fatto il suo lavoro: si chiude tutto, il test fallisce.
+                         aperti.ForEach(Sub(x) If x IsNot f Then x.Hide())
+                     ElseIf dialogo IsNot Nothing AndAlso dialogo.Text = EasyZ109.My.Resources.SelPDFSaveFile Then
+                         dialogo.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = nome
+                         CType(dialogo.AcceptButton, Button).PerformClick()
+                     ElseIf dialogo IsNot Nothing Then
+                         ' Il dialogo di stampa: nessuna stampante qui, si annulla.
+                         dialogo.Close()
+                         passo = 3
+                     ElseIf vista IsNot Nothing AndAlso passo = 0 Then
+                         passo = 1
+                         r.BeginInvoke(Sub() Clic(r, "btnPDF_Click"))
+                     ElseIf vista IsNot Nothing AndAlso passo = 1 AndAlso IO.File.Exists(nome) Then
+                         passo = 2
+                         r.BeginInvoke(Sub() Clic(r, "btnPrint_Click"))
+                     ElseIf vista IsNot Nothing AndAlso passo = 3 Then
+                         Clic(r, "btnOk_Click")
+                     End If
+                 End Sub)
         Assert.Equal(3, passo)
         pdf = Text.Encoding.GetEncoding(28591).GetString(IO.File.ReadAllBytes(nome))
         IO.File.Delete(nome)
