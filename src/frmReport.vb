@@ -70,8 +70,9 @@ Public Class frmReport
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
-        ' Hides rather than closes, so the form and its data are not disposed here.
-        Me.Hide()
+        ' Closes: shown with ShowDialog, the form is not disposed, so it keeps its data; hiding it
+        ' would leave the main window disabled under Mono.
+        Me.Close()
     End Sub
 
     Private Sub ReportViewer1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportViewer1.Load

@@ -39,7 +39,7 @@ Public Class ReportTest
 
     ''' <summary>
     ''' Report dalla pagina dei dip-switch; il suo pulsante PDF salva il file (dialogo guidato), la
-    ''' stampa si annulla, OK lo nasconde. Restituisce il report e i testi scritti nel PDF.
+    ''' stampa si annulla, OK lo chiude. Restituisce il report e i testi scritti nel PDF.
     ''' </summary>
     Function Report(ByRef pdf As String) As EasyZ109.frmReport
         Dim nome As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".pdf")
@@ -103,6 +103,8 @@ Public Class ReportTest
         ' Z109REGBP lascia vuote le due immagini di SW3.
         Assert.Equal(immagini, Regex.Matches(pdf, "/Subtype /Image").Count)
         Assert.False(r.Visible)
+        ' Chiuso con OK, il report riabilita la finestra principale.
+        Assert.True(f.Enabled)
     End Sub
 
     <Fact>
