@@ -185,6 +185,8 @@ Partial Public Class Procedura_guidata
                 Return True
 
             End If
+            mCom.Serial_Close()
+            Return False
 
         Catch ex As Exception
             If mCom.Serial_isOpen Then

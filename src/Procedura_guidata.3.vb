@@ -138,7 +138,7 @@ Partial Public Class Procedura_guidata
                     ' span, scaled to 0-10000. Example: on a scale of 0 to 1000, an alarm of 250
                     ' gives 250 × 10 = 2500. Equal start and end make the span zero; the division
                     ' then throws and the Catch reports a send error.
-                    data(9) = Int32_To_UnsignedShort(aCP - Me.nudInizioScalaIngresso1.Value) * (10000 / (Me.nudFineScalaIngresso1.Value - Me.nudInizioScalaIngresso1.Value))
+                    data(9) = Int32_To_UnsignedShort((aCP - Me.nudInizioScalaIngresso1.Value) * (10000 / (Me.nudFineScalaIngresso1.Value - Me.nudInizioScalaIngresso1.Value)))
                 End If
                 If getIndexIN() = 15 Then
                     data(10) = Int32_To_UnsignedShort(Me.numAllarmeIsteresi.Value * 100.0)
@@ -146,7 +146,7 @@ Partial Public Class Procedura_guidata
                     data(10) = Int32_To_UnsignedShort(Me.numAllarmeIsteresi.Value * 10.0)
                 Else
                     Dim aCP As Int32 = Me.numAllarmeIsteresi.Value
-                    data(10) = Int32_To_UnsignedShort(aCP - Me.nudInizioScalaIngresso1.Value) * (10000 / (Me.nudFineScalaIngresso1.Value - Me.nudInizioScalaIngresso1.Value))
+                    data(10) = Int32_To_UnsignedShort((aCP - Me.nudInizioScalaIngresso1.Value) * (10000 / (Me.nudFineScalaIngresso1.Value - Me.nudInizioScalaIngresso1.Value)))
                 End If
                 ' Trip time goes in the high byte and return time in the low byte. Example: 5 and
                 ' 3 give 1283. The values are read back from register 89 with \256 and And &HFF.
@@ -261,276 +261,281 @@ Partial Public Class Procedura_guidata
         Return (reply(ind) * 65536L + reply(ind + 1))
     End Function
     ''' <summary>
-    ''' Reads register 13, then 78-87, then 88-91, filling the form as it goes. Any empty reply
-    ''' closes the port, shows the read error and returns False, with fields from earlier reads
-    ''' already changed.
+    ''' Reads register 13, then 78-87, then 88-91, filling the form as it goes. Any empty reply,
+    ''' or a value that a field cannot take, closes the port, shows the read error and returns
+    ''' False, with fields from earlier reads already changed.
     ''' </summary>
     Private Function receiveModbus() As Boolean
-        If mCom.Serial_isOpen Then mCom.Serial_Close()
-        mCom.Serial_Open(Me.cmbModbusCom.Items(Me.cmbModbusCom.SelectedIndex), 9600, Parity.None, 8, 1, 300, Handshake.None)
-        mRtu.Modbus_setSerial(mCom)
-        mRtu.nRetry = 3
-        mRtu.Address = 1  '1 until not supported broad address
-        mRtu.Timeout = 300
+        Try
+            If mCom.Serial_isOpen Then mCom.Serial_Close()
+            mCom.Serial_Open(Me.cmbModbusCom.Items(Me.cmbModbusCom.SelectedIndex), 9600, Parity.None, 8, 1, 300, Handshake.None)
+            mRtu.Modbus_setSerial(mCom)
+            mRtu.nRetry = 3
+            mRtu.Address = 1  '1 until not supported broad address
+            mRtu.Timeout = 300
 
-        Dim reply() As Int32 = New Integer() {}
-        Dim raw() As Int32 = New Int32() {}
+            Dim reply() As Int32 = New Integer() {}
+            Dim raw() As Int32 = New Int32() {}
 
-        pBar2.Value = 10
+            pBar2.Value = 10
 
-        mRtu.Timeout = 600
-        reply = New Integer(2) {}
-        raw = New Int32(2) {}
-        ' Register 13 is read first, so a silent device fails before any field changes.
-        raw = mRtu.Read_Holding_Registers(13, 1)
-        If raw.Length = 0 Then
-            rcvModbusError(Nothing)
-            Return False
-        End If
-        reply = mRtu.Read_Holding_Registers(78, 10)
-        If reply.Length = 0 Then
-            rcvModbusError(Nothing)
-            Return False
-        End If
-        pBar2.Value = 33
-        ' The low byte of register 85 is the input code. PT2 codes start at 4 and TC2 codes at 8,
-        ' so lower values are raised to those.
-        Dim nIn As Int16 = reply(7) And &HFF
-        If tipo = tipoZ109.Z109PT2 And nIn < 4 Then nIn = 4
-        If tipo = tipoZ109.Z109TC2 And nIn < 8 Then nIn = 8
-        cmbInput.SelectedIndex = toIndexIN(nIn - 1)
-
-        Dim min As Double
-        Dim max As Double
-
-        ' Register 13 bits 2-7 nonzero selects a preset range. Bits 8-11 pick the input and its
-        ' tables, and bits 5-7 (p) and 2-4 (s) are 1-based positions in the start and end tables.
-        ' Example: &HC48 gives input index 3, p = 2 and s = 2, so the scale is -30 to 40.
-        If raw(0) And &HFC Then
-            Dim p As Integer = (raw(0) And &HE0) / 32
-            Dim s As Integer = (raw(0) And &H1C) / 4
-
-            Dim p10(6) As Integer
-            Dim s10(6) As Integer
-            ' All sixteen values of bits 8-11 have a branch, so p10 and s10 are always replaced
-            ' before they are indexed.
-            If (raw(0) And &HF00) = &H0 Then
-                cmbInput.SelectedIndex = toIndexIN(0)
-                p10 = {0, 400, 1000, 2000, -5000, -10000, -20000}
-                s10 = {100, 200, 500, 1000, 5000, 10000, 20000}
-            ElseIf (raw(0) And &HF00) = &H800 Then
-                cmbInput.SelectedIndex = toIndexIN(1)
-                p10 = {0, 500, 1000, 2000, 5000, 10000, 15000}
-                s10 = {1000, 2000, 3000, 5000, 10000, 15000, 25000}
-            ElseIf (raw(0) And &HF00) = &H400 Then
-                cmbInput.SelectedIndex = toIndexIN(2)
-                p10 = {0, 1000, 4000, -1000, -5000, -10000, -20000}
-                s10 = {1000, 2000, 3000, 4000, 5000, 10000, 20000}
-            ElseIf (raw(0) And &HF00) = &HC00 Then
-                cmbInput.SelectedIndex = toIndexIN(3)
-                p10 = {-50, -30, -20, 0, 20, 30, 50}
-                s10 = {20, 40, 50, 80, 100, 150, 200}
-            ElseIf (raw(0) And &HF00) = &H200 Then
-                cmbInput.SelectedIndex = toIndexIN(4)
-                p10 = {-200, -100, -50, 0, 50, 100, 200}
-                s10 = {50, 100, 200, 300, 400, 500, 600}
-            ElseIf (raw(0) And &HF00) = &HA00 Then
-                cmbInput.SelectedIndex = toIndexIN(5)
-                p10 = {-200, -100, -50, 0, 50, 100, 150}
-                s10 = {0, 50, 100, 150, 200, 300, 400}
-            ElseIf (raw(0) And &HF00) = &H600 Then
-                cmbInput.SelectedIndex = toIndexIN(6)
-                p10 = {-200, -100, -50, 0, 50, 100, 200}
-                s10 = {0, 50, 100, 150, 200, 300, 400}
-            ElseIf (raw(0) And &HF00) = &HE00 Then
-                cmbInput.SelectedIndex = toIndexIN(7)
-                p10 = {-200, -100, 0, 100, 200, 300, 500}
-                s10 = {100, 200, 300, 400, 500, 800, 1000}
-            ElseIf (raw(0) And &HF00) = &H100 Then
-                cmbInput.SelectedIndex = toIndexIN(8)
-                p10 = {-200, -100, 0, 100, 200, 300, 500}
-                s10 = {200, 400, 600, 800, 1000, 1200, 1300}
-            ElseIf (raw(0) And &HF00) = &H900 Then
-                cmbInput.SelectedIndex = toIndexIN(9)
-                p10 = {0, 100, 200, 300, 400, 600, 800}
-                s10 = {400, 600, 800, 1000, 1200, 1400, 1750}
-            ElseIf (raw(0) And &HF00) = &H500 Then
-                cmbInput.SelectedIndex = toIndexIN(10)
-                p10 = {0, 100, 200, 300, 400, 600, 800}
-                s10 = {400, 600, 800, 1000, 1200, 1400, 1750}
-            ElseIf (raw(0) And &HF00) = &HD00 Then
-                cmbInput.SelectedIndex = toIndexIN(11)
-                p10 = {-200, -100, -50, 0, 50, 100, 150}
-                s10 = {50, 100, 150, 200, 250, 300, 400}
-            ElseIf (raw(0) And &HF00) = &H300 Then
-                cmbInput.SelectedIndex = toIndexIN(12)
-                p10 = {0, 500, 600, 700, 800, 1000, 1200}
-                s10 = {500, 600, 800, 1000, 1200, 1500, 1800}
-            ElseIf (raw(0) And &HF00) = &HB00 Then
-                cmbInput.SelectedIndex = toIndexIN(13)
-                p10 = {-200, -100, 0, 100, 150, 200, 400}
-                s10 = {50, 100, 200, 300, 400, 600, 800}
-            ElseIf (raw(0) And &HF00) = &H700 Then
-                cmbInput.SelectedIndex = toIndexIN(14)
-                p10 = {-200, -100, 0, 100, 200, 300, 500}
-                s10 = {200, 400, 600, 800, 1000, 1200, 1300}
-            ElseIf (raw(0) And &HF00) = &HF00 Then
-                cmbInput.SelectedIndex = toIndexIN(15)
-                p10 = {0, 10, 20, 30, 40, 50, 60}
-                s10 = {40, 50, 60, 70, 80, 90, 100}
+            mRtu.Timeout = 600
+            reply = New Integer(2) {}
+            raw = New Int32(2) {}
+            ' Register 13 is read first, so a silent device fails before any field changes.
+            raw = mRtu.Read_Holding_Registers(13, 1)
+            If raw.Length = 0 Then
+                rcvModbusError(Nothing)
+                Return False
             End If
-            min = p10(p - 1)
-            max = s10(s - 1)
-        Else
-            ' With no preset, the scale comes from registers 78 and 79, using the same factors as
-            ' on send.
-            If getIndexIN() = 15 Then
-                min = getint(reply(1)) / 100
-                max = getint(reply(0)) / 100
-            ElseIf getIndexIN() <> 0 And getIndexIN() <> 2 And getIndexIN() <> 1 Then
-                min = getint(reply(1)) / 10
-                max = getint(reply(0)) / 10
+            reply = mRtu.Read_Holding_Registers(78, 10)
+            If reply.Length = 0 Then
+                rcvModbusError(Nothing)
+                Return False
+            End If
+            pBar2.Value = 33
+            ' The low byte of register 85 is the input code. PT2 codes start at 4 and TC2 codes at 8,
+            ' so lower values are raised to those.
+            Dim nIn As Int16 = reply(7) And &HFF
+            If tipo = tipoZ109.Z109PT2 And nIn < 4 Then nIn = 4
+            If tipo = tipoZ109.Z109TC2 And nIn < 8 Then nIn = 8
+            cmbInput.SelectedIndex = toIndexIN(nIn - 1)
+
+            Dim min As Double
+            Dim max As Double
+
+            ' Register 13 bits 2-7 nonzero selects a preset range. Bits 8-11 pick the input and its
+            ' tables, and bits 5-7 (p) and 2-4 (s) are 1-based positions in the start and end tables.
+            ' Example: &HC48 gives input index 3, p = 2 and s = 2, so the scale is -30 to 40.
+            If raw(0) And &HFC Then
+                Dim p As Integer = (raw(0) And &HE0) / 32
+                Dim s As Integer = (raw(0) And &H1C) / 4
+
+                Dim p10(6) As Integer
+                Dim s10(6) As Integer
+                ' All sixteen values of bits 8-11 have a branch, so p10 and s10 are always replaced
+                ' before they are indexed.
+                If (raw(0) And &HF00) = &H0 Then
+                    cmbInput.SelectedIndex = toIndexIN(0)
+                    p10 = {0, 400, 1000, 2000, -5000, -10000, -20000}
+                    s10 = {100, 200, 500, 1000, 5000, 10000, 20000}
+                ElseIf (raw(0) And &HF00) = &H800 Then
+                    cmbInput.SelectedIndex = toIndexIN(1)
+                    p10 = {0, 500, 1000, 2000, 5000, 10000, 15000}
+                    s10 = {1000, 2000, 3000, 5000, 10000, 15000, 25000}
+                ElseIf (raw(0) And &HF00) = &H400 Then
+                    cmbInput.SelectedIndex = toIndexIN(2)
+                    p10 = {0, 1000, 4000, -1000, -5000, -10000, -20000}
+                    s10 = {1000, 2000, 3000, 4000, 5000, 10000, 20000}
+                ElseIf (raw(0) And &HF00) = &HC00 Then
+                    cmbInput.SelectedIndex = toIndexIN(3)
+                    p10 = {-50, -30, -20, 0, 20, 30, 50}
+                    s10 = {20, 40, 50, 80, 100, 150, 200}
+                ElseIf (raw(0) And &HF00) = &H200 Then
+                    cmbInput.SelectedIndex = toIndexIN(4)
+                    p10 = {-200, -100, -50, 0, 50, 100, 200}
+                    s10 = {50, 100, 200, 300, 400, 500, 600}
+                ElseIf (raw(0) And &HF00) = &HA00 Then
+                    cmbInput.SelectedIndex = toIndexIN(5)
+                    p10 = {-200, -100, -50, 0, 50, 100, 150}
+                    s10 = {0, 50, 100, 150, 200, 300, 400}
+                ElseIf (raw(0) And &HF00) = &H600 Then
+                    cmbInput.SelectedIndex = toIndexIN(6)
+                    p10 = {-200, -100, -50, 0, 50, 100, 200}
+                    s10 = {0, 50, 100, 150, 200, 300, 400}
+                ElseIf (raw(0) And &HF00) = &HE00 Then
+                    cmbInput.SelectedIndex = toIndexIN(7)
+                    p10 = {-200, -100, 0, 100, 200, 300, 500}
+                    s10 = {100, 200, 300, 400, 500, 800, 1000}
+                ElseIf (raw(0) And &HF00) = &H100 Then
+                    cmbInput.SelectedIndex = toIndexIN(8)
+                    p10 = {-200, -100, 0, 100, 200, 300, 500}
+                    s10 = {200, 400, 600, 800, 1000, 1200, 1300}
+                ElseIf (raw(0) And &HF00) = &H900 Then
+                    cmbInput.SelectedIndex = toIndexIN(9)
+                    p10 = {0, 100, 200, 300, 400, 600, 800}
+                    s10 = {400, 600, 800, 1000, 1200, 1400, 1750}
+                ElseIf (raw(0) And &HF00) = &H500 Then
+                    cmbInput.SelectedIndex = toIndexIN(10)
+                    p10 = {0, 100, 200, 300, 400, 600, 800}
+                    s10 = {400, 600, 800, 1000, 1200, 1400, 1750}
+                ElseIf (raw(0) And &HF00) = &HD00 Then
+                    cmbInput.SelectedIndex = toIndexIN(11)
+                    p10 = {-200, -100, -50, 0, 50, 100, 150}
+                    s10 = {50, 100, 150, 200, 250, 300, 400}
+                ElseIf (raw(0) And &HF00) = &H300 Then
+                    cmbInput.SelectedIndex = toIndexIN(12)
+                    p10 = {0, 500, 600, 700, 800, 1000, 1200}
+                    s10 = {500, 600, 800, 1000, 1200, 1500, 1800}
+                ElseIf (raw(0) And &HF00) = &HB00 Then
+                    cmbInput.SelectedIndex = toIndexIN(13)
+                    p10 = {-200, -100, 0, 100, 150, 200, 400}
+                    s10 = {50, 100, 200, 300, 400, 600, 800}
+                ElseIf (raw(0) And &HF00) = &H700 Then
+                    cmbInput.SelectedIndex = toIndexIN(14)
+                    p10 = {-200, -100, 0, 100, 200, 300, 500}
+                    s10 = {200, 400, 600, 800, 1000, 1200, 1300}
+                ElseIf (raw(0) And &HF00) = &HF00 Then
+                    cmbInput.SelectedIndex = toIndexIN(15)
+                    p10 = {0, 10, 20, 30, 40, 50, 60}
+                    s10 = {40, 50, 60, 70, 80, 90, 100}
+                End If
+                min = p10(p - 1)
+                max = s10(s - 1)
             Else
-                min = getint(reply(1))
-                max = getint(reply(0))
+                ' With no preset, the scale comes from registers 78 and 79, using the same factors as
+                ' on send.
+                If getIndexIN() = 15 Then
+                    min = getint(reply(1)) / 100
+                    max = getint(reply(0)) / 100
+                ElseIf getIndexIN() <> 0 And getIndexIN() <> 2 And getIndexIN() <> 1 Then
+                    min = getint(reply(1)) / 10
+                    max = getint(reply(0)) / 10
+                Else
+                    min = getint(reply(1))
+                    max = getint(reply(0))
+                End If
+                ' A value equal to or beyond either bound is replaced by a bound, so the assignment
+                ' below stays within the control's range.
+                If max >= Me.nudFineScalaIngresso1.Maximum Or max <= Me.nudFineScalaIngresso1.Minimum Then max = Me.nudFineScalaIngresso1.Maximum
+                If min >= Me.nudInizioScalaIngresso1.Maximum Or min <= Me.nudInizioScalaIngresso1.Minimum Then min = Me.nudInizioScalaIngresso1.Minimum
             End If
-            ' A value equal to or beyond either bound is replaced by a bound, so the assignment
-            ' below stays within the control's range.
-            If max >= Me.nudFineScalaIngresso1.Maximum Or max <= Me.nudFineScalaIngresso1.Minimum Then max = Me.nudFineScalaIngresso1.Maximum
-            If min >= Me.nudInizioScalaIngresso1.Maximum Or min <= Me.nudInizioScalaIngresso1.Minimum Then min = Me.nudInizioScalaIngresso1.Minimum
-        End If
-        Me.nudInizioScalaIngresso1.Value = min
-        Me.nudFineScalaIngresso1.Value = max
+            Me.nudInizioScalaIngresso1.Value = min
+            Me.nudFineScalaIngresso1.Value = max
 
-        Me.cmbFili.SelectedIndex = (reply(8) And &H8000) \ 32768
-        ' With bit 13 clear the index is 0; with it set, bit 12 chooses index 1 or 2.
-        If reply(8) And &H2000 Then
-            If reply(8) And &H1000 Then
-                Me.cmbRej.SelectedIndex = 2
+            Me.cmbFili.SelectedIndex = (reply(8) And &H8000) \ 32768
+            ' With bit 13 clear the index is 0; with it set, bit 12 chooses index 1 or 2.
+            If reply(8) And &H2000 Then
+                If reply(8) And &H1000 Then
+                    Me.cmbRej.SelectedIndex = 2
+                Else
+                    Me.cmbRej.SelectedIndex = 1
+                End If
             Else
-                Me.cmbRej.SelectedIndex = 1
+                Me.cmbRej.SelectedIndex = 0
             End If
-        Else
-            Me.cmbRej.SelectedIndex = 0
-        End If
-        Me.cmbRes.SelectedIndex = (reply(8) And &HC00) \ 1024
-        If tipo = tipoZ109.Z109REGBP Then
-            ' Bit 3 set means index 0, matching what sendModbus writes.
-            If (reply(8) And 8) = 0 Then Me.cmbOutTipo.SelectedIndex = 1 Else Me.cmbOutTipo.SelectedIndex = 0
-        Else
-            Me.cmbOutTipo.SelectedIndex = 0
-        End If
-        ' Outside REGBP only the ×800 factor is read back, because cmbOutTipo was set to 0 above.
-        ' Example: 9600 reads as 12.
-        If tipo <> tipoZ109.Z109REGBP Then
-            Me.nudOutInizioScala.Value = getint(reply(3)) / 800
-            Me.numOutInf.Value = getint(reply(5)) / 800
-            Me.nudOutFineScala.Value = getint(reply(2)) / 800
-            Me.numOutSup.Value = getint(reply(4)) / 800
-            Me.numOutFault.Value = getint(reply(6)) / 800
-            tmp_nudOutInizioScala = getint(reply(3)) / 800
-            tmp_numOutInf = getint(reply(5)) / 800
-            tmp_nudOutFineScala = getint(reply(2)) / 800
-            tmp_numOutSup = getint(reply(4)) / 800
-            tmp_numOutFault = getint(reply(6)) / 800
-        ElseIf Me.cmbOutTipo.SelectedIndex = 0 Then '420
-            'Nella modalita' PID, l'offset aumenta di 4000 (4mA)
-            Me.nudOutInizioScala.Value = (getint(reply(3)) - 4000) / 400
-            Me.numOutInf.Value = (getint(reply(5)) - 4000) / 400
-            Me.nudOutFineScala.Value = (getint(reply(2)) - 4000) / 400
-            Me.numOutSup.Value = (getint(reply(4)) - 4000) / 400
-            Me.numOutFault.Value = (getint(reply(6)) - 4000) / 400
-        Else '020
-            'Nella modalita' PID, l'offset aumenta di 4000 (4mA)
-            Me.nudOutInizioScala.Value = (getint(reply(3)) - 4000) / 200
-            Me.numOutInf.Value = (getint(reply(5)) - 4000) / 200
-            Me.nudOutFineScala.Value = (getint(reply(2)) - 4000) / 200
-            Me.numOutSup.Value = (getint(reply(4)) - 4000) / 200
-            Me.numOutFault.Value = (getint(reply(6)) - 4000) / 200
-        End If
-        Me.cmbOutFiltro.SelectedIndex = reply(7) \ 256
-        Me.cmbOutLin.SelectedIndex = (reply(8) And &H100) \ 256
+            Me.cmbRes.SelectedIndex = (reply(8) And &HC00) \ 1024
+            If tipo = tipoZ109.Z109REGBP Then
+                ' Bit 3 set means index 0, matching what sendModbus writes.
+                If (reply(8) And 8) = 0 Then Me.cmbOutTipo.SelectedIndex = 1 Else Me.cmbOutTipo.SelectedIndex = 0
+            Else
+                Me.cmbOutTipo.SelectedIndex = 0
+            End If
+            ' Outside REGBP only the ×800 factor is read back, because cmbOutTipo was set to 0 above.
+            ' Example: 9600 reads as 12.
+            If tipo <> tipoZ109.Z109REGBP Then
+                Me.nudOutInizioScala.Value = getint(reply(3)) / 800
+                Me.numOutInf.Value = getint(reply(5)) / 800
+                Me.nudOutFineScala.Value = getint(reply(2)) / 800
+                Me.numOutSup.Value = getint(reply(4)) / 800
+                Me.numOutFault.Value = getint(reply(6)) / 800
+                tmp_nudOutInizioScala = getint(reply(3)) / 800
+                tmp_numOutInf = getint(reply(5)) / 800
+                tmp_nudOutFineScala = getint(reply(2)) / 800
+                tmp_numOutSup = getint(reply(4)) / 800
+                tmp_numOutFault = getint(reply(6)) / 800
+            ElseIf Me.cmbOutTipo.SelectedIndex = 0 Then '420
+                'Nella modalita' PID, l'offset aumenta di 4000 (4mA)
+                Me.nudOutInizioScala.Value = (getint(reply(3)) - 4000) / 400
+                Me.numOutInf.Value = (getint(reply(5)) - 4000) / 400
+                Me.nudOutFineScala.Value = (getint(reply(2)) - 4000) / 400
+                Me.numOutSup.Value = (getint(reply(4)) - 4000) / 400
+                Me.numOutFault.Value = (getint(reply(6)) - 4000) / 400
+            Else '020
+                'Nella modalita' PID, l'offset aumenta di 4000 (4mA)
+                Me.nudOutInizioScala.Value = (getint(reply(3)) - 4000) / 200
+                Me.numOutInf.Value = (getint(reply(5)) - 4000) / 200
+                Me.nudOutFineScala.Value = (getint(reply(2)) - 4000) / 200
+                Me.numOutSup.Value = (getint(reply(4)) - 4000) / 200
+                Me.numOutFault.Value = (getint(reply(6)) - 4000) / 200
+            End If
+            Me.cmbOutFiltro.SelectedIndex = reply(7) \ 256
+            Me.cmbOutLin.SelectedIndex = (reply(8) And &H100) \ 256
 
-        Dim d As Double
-        If getIndexIN() = 15 Then
-            d = getint(reply(9)) / 100
-        ElseIf getIndexIN() <> 0 And getIndexIN() <> 2 And getIndexIN() <> 1 Then
-            d = getint(reply(9)) / 10
-        Else
-            d = getint(reply(9))
-        End If
-        ' An out-of-range alarm falls back to the control minimum; a value equal to a bound also
-        ' counts as out of range.
-        If d >= Me.numAllarme.Maximum Or d <= Me.numAllarme.Minimum Then d = Me.numAllarme.Minimum
-
-        ' These types show no alarm settings, so their alarm fields are zeroed.
-        If tipo = tipoZ109.Z109PT2 Or tipo = tipoZ109.Z109UI2 Or tipo = tipoZ109.Z109TC2 Then
-            Me.numAllarme.Value = 0
-            Me.cmbAllarmeTipo.SelectedIndex = 0
-            Me.cmbAllarmeTipo2.SelectedIndex = 0
-            Me.cmbAllarmeFault.SelectedIndex = 0
-        Else
+            Dim d As Double
             If getIndexIN() = 15 Then
-                Me.numAllarme.Value = d
+                d = getint(reply(9)) / 100
             ElseIf getIndexIN() <> 0 And getIndexIN() <> 2 And getIndexIN() <> 1 Then
-                Me.numAllarme.Value = d
-            ElseIf tipo <> tipoZ109.Z109REG1 Then
-                ' Reverses the send-side mapping, so 2500 on a 0 to 1000 scale reads back as 250.
-                ' For REG1 the field keeps its previous value.
-                Me.numAllarme.Value = d / 10000 * (max - min) + min
+                d = getint(reply(9)) / 10
+            Else
+                d = getint(reply(9))
             End If
-            Me.cmbAllarmeTipo.SelectedIndex = (reply(8) And &H80) \ 128
-            Me.cmbAllarmeTipo2.SelectedIndex = (reply(8) And &H40) \ 64
-            Me.cmbAllarmeFault.SelectedIndex = (reply(8) And &H10) \ 16
-        End If
+            ' An out-of-range alarm falls back to the control minimum; a value equal to a bound also
+            ' counts as out of range.
+            If d >= Me.numAllarme.Maximum Or d <= Me.numAllarme.Minimum Then d = Me.numAllarme.Minimum
 
-        'READ EEPROM PARAMETERS
-        reply = mRtu.Read_Holding_Registers(88, 4)
-        ' This second read starts at register 88: reply(0) is hysteresis, reply(1) the alarm
-        ' times, reply(2) NTC R25 and reply(3) NTC B.
-        If reply.Length = 0 Then
-            rcvModbusError(Nothing)
+            ' These types show no alarm settings, so their alarm fields are zeroed.
+            If tipo = tipoZ109.Z109PT2 Or tipo = tipoZ109.Z109UI2 Or tipo = tipoZ109.Z109TC2 Then
+                Me.numAllarme.Value = 0
+                Me.cmbAllarmeTipo.SelectedIndex = 0
+                Me.cmbAllarmeTipo2.SelectedIndex = 0
+                Me.cmbAllarmeFault.SelectedIndex = 0
+            Else
+                If getIndexIN() = 15 Then
+                    Me.numAllarme.Value = d
+                ElseIf getIndexIN() <> 0 And getIndexIN() <> 2 And getIndexIN() <> 1 Then
+                    Me.numAllarme.Value = d
+                ElseIf tipo <> tipoZ109.Z109REG1 Then
+                    ' Reverses the send-side mapping, so 2500 on a 0 to 1000 scale reads back as 250.
+                    ' For REG1 the field keeps its previous value.
+                    Me.numAllarme.Value = d / 10000 * (max - min) + min
+                End If
+                Me.cmbAllarmeTipo.SelectedIndex = (reply(8) And &H80) \ 128
+                Me.cmbAllarmeTipo2.SelectedIndex = (reply(8) And &H40) \ 64
+                Me.cmbAllarmeFault.SelectedIndex = (reply(8) And &H10) \ 16
+            End If
+
+            'READ EEPROM PARAMETERS
+            reply = mRtu.Read_Holding_Registers(88, 4)
+            ' This second read starts at register 88: reply(0) is hysteresis, reply(1) the alarm
+            ' times, reply(2) NTC R25 and reply(3) NTC B.
+            If reply.Length = 0 Then
+                rcvModbusError(Nothing)
+                Return False
+            End If
+            pBar2.Value = 66
+            If tipo = tipoZ109.Z109PT2 Or tipo = tipoZ109.Z109UI2 Or tipo = tipoZ109.Z109TC2 Then
+                Me.numAllarmeIsteresi.Value = 0
+                Me.numAllarmeTempoScatto.Value = 0
+                Me.numAllarmeTempoRientro.Value = 0
+            Else
+                If getIndexIN() = 15 Then
+                    d = getint(reply(0)) / 100
+                ElseIf getIndexIN() <> 0 And getIndexIN() <> 2 And getIndexIN() <> 1 Then
+                    d = getint(reply(0)) / 10
+                Else
+                    d = getint(reply(0))
+                End If
+                If d >= Me.numAllarmeIsteresi.Maximum Or d <= Me.numAllarmeIsteresi.Minimum Then d = Me.numAllarmeIsteresi.Minimum
+
+                If getIndexIN() = 15 Then
+                    Me.numAllarmeIsteresi.Value = d
+                ElseIf getIndexIN() <> 0 And getIndexIN() <> 2 And getIndexIN() <> 1 Then
+                    Me.numAllarmeIsteresi.Value = d
+                ElseIf tipo <> tipoZ109.Z109REG1 Then
+                    Me.numAllarmeIsteresi.Value = d / 10000 * (max - min) + min
+                End If
+                Me.numAllarmeTempoScatto.Value = reply(1) \ 256
+                Me.numAllarmeTempoRientro.Value = reply(1) And &HFF
+            End If
+            d = getint(reply(2))
+            If d >= numNTCR25.Maximum Or d <= numNTCR25.Minimum Then d = numNTCR25.Minimum
+            numNTCR25.Value = d
+
+            d = getint(reply(3))
+            If d >= numNTCB.Maximum Or d <= numNTCB.Minimum Then d = numNTCB.Minimum
+            numNTCB.Value = d
+
+
+            pBar2.Value = 100
+            mCom.Serial_Close()
+
+            visualizzaMsg(My.Resources.ReadOk)
+            Return True
+        Catch ex As Exception
+            rcvModbusError(ex)
             Return False
-        End If
-        pBar2.Value = 66
-        If tipo = tipoZ109.Z109PT2 Or tipo = tipoZ109.Z109UI2 Or tipo = tipoZ109.Z109TC2 Then
-            Me.numAllarmeIsteresi.Value = 0
-            Me.numAllarmeTempoScatto.Value = 0
-            Me.numAllarmeTempoRientro.Value = 0
-        Else
-            If getIndexIN() = 15 Then
-                d = getint(reply(0)) / 100
-            ElseIf getIndexIN() <> 0 And getIndexIN() <> 2 And getIndexIN() <> 1 Then
-                d = getint(reply(0)) / 10
-            Else
-                d = getint(reply(0))
-            End If
-            If d >= Me.numAllarmeIsteresi.Maximum Or d <= Me.numAllarmeIsteresi.Minimum Then d = Me.numAllarmeIsteresi.Minimum
-
-            If getIndexIN() = 15 Then
-                Me.numAllarmeIsteresi.Value = d
-            ElseIf getIndexIN() <> 0 And getIndexIN() <> 2 And getIndexIN() <> 1 Then
-                Me.numAllarmeIsteresi.Value = d
-            ElseIf tipo <> tipoZ109.Z109REG1 Then
-                Me.numAllarmeIsteresi.Value = d / 10000 * (max - min) + min
-            End If
-            Me.numAllarmeTempoScatto.Value = reply(1) \ 256
-            Me.numAllarmeTempoRientro.Value = reply(1) And &HFF
-        End If
-        d = getint(reply(2))
-        If d >= numNTCR25.Maximum Or d <= numNTCR25.Minimum Then d = numNTCR25.Minimum
-        numNTCR25.Value = d
-
-        d = getint(reply(3))
-        If d >= numNTCB.Maximum Or d <= numNTCB.Minimum Then d = numNTCB.Minimum
-        numNTCB.Value = d
-
-
-        pBar2.Value = 100
-        mCom.Serial_Close()
-
-        visualizzaMsg(My.Resources.ReadOk)
-        Return True
+        End Try
     End Function
     Private Sub rcvModbusError(ByVal ex As Exception)
         If mCom.Serial_isOpen Then

@@ -173,36 +173,36 @@ Partial Public Class Procedura_guidata
         Try
             'vers=v106
             Dim updurl As String = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdate, "")
-            Dim updtext As New Xml.XmlTextReader(updurl)
-            ' With no resolver, DTDs or external entities named in the downloaded file are not
-            ' fetched.
-            updtext.XmlResolver = Nothing
+            Using updtext As New Xml.XmlTextReader(updurl)
+                ' With no resolver, DTDs or external entities named in the downloaded file are not
+                ' fetched.
+                updtext.XmlResolver = Nothing
 
-            updtext.MoveToContent()
-            Dim name As String = ""
-            ' Only a root element whose name matches the configured update name is read. Otherwise
-            ' vers stays Nothing.
-            If updtext.NodeType = Xml.XmlNodeType.Element _
-                    And updtext.Name = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdateName, "") Then
+                updtext.MoveToContent()
+                Dim name As String = ""
+                ' Only a root element whose name matches the configured update name is read. Otherwise
+                ' vers stays Nothing.
+                If updtext.NodeType = Xml.XmlNodeType.Element _
+                        And updtext.Name = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdateName, "") Then
 
-                While updtext.Read
-                    If updtext.NodeType = Xml.XmlNodeType.Element Then
-                        ' name holds the most recently opened element, so each text node is taken
-                        ' as the value of the element around it.
-                        name = updtext.Name
-                    Else
-                        If updtext.NodeType = Xml.XmlNodeType.Text And updtext.HasValue Then
-                            If name = "version" Then
-                                vers = convertVersionDratefen(updtext.Value)
-                            ElseIf name = "url" Then
-                                url = updtext.Value
+                    While updtext.Read
+                        If updtext.NodeType = Xml.XmlNodeType.Element Then
+                            ' name holds the most recently opened element, so each text node is taken
+                            ' as the value of the element around it.
+                            name = updtext.Name
+                        Else
+                            If updtext.NodeType = Xml.XmlNodeType.Text And updtext.HasValue Then
+                                If name = "version" Then
+                                    vers = convertVersionDratefen(updtext.Value)
+                                ElseIf name = "url" Then
+                                    url = updtext.Value
+                                End If
                             End If
                         End If
-                    End If
 
-                End While
-            End If
-            updtext.Close()
+                    End While
+                End If
+            End Using
 
             ' Version.CompareTo(Nothing) returns 1, so when no version was found the up-to-date
             ' message is shown. The url is opened only after the user confirms.
@@ -244,11 +244,11 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private Sub Timer2_action()
         Try
-            Dim current As Integer = cmbModbusCom.SelectedIndex
+            Dim current As Object = cmbModbusCom.SelectedItem
             Dim ports() As String = mCom.Get_Serial()
 
             ' Ports are listed in descending order, and the previous selection is restored by
-            ' index. Any exception is swallowed so that the periodic refresh keeps running.
+            ' name. Any exception is swallowed so that the periodic refresh keeps running.
             Array.Sort(ports)
             Array.Reverse(ports)
 
@@ -258,7 +258,7 @@ Partial Public Class Procedura_guidata
             Next
 
             If ports.Length > 0 Then
-                cmbModbusCom.SelectedIndex = current
+                cmbModbusCom.SelectedItem = current
             End If
 
         Catch ex As Exception

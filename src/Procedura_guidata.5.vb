@@ -174,6 +174,7 @@ Partial Public Class Procedura_guidata
 
         Dim f As New frmReport(reportRow, imgs, "", tipo)
         f.ShowDialog()
+        f.Dispose()
 
     End Sub
 

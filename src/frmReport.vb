@@ -70,8 +70,8 @@ Public Class frmReport
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
-        ' Closes: shown with ShowDialog, the form is not disposed, so it keeps its data; hiding it
-        ' would leave the main window disabled under Mono.
+        ' Closes: shown with ShowDialog, the form is not disposed by closing (its caller disposes
+        ' it); hiding it would leave the main window disabled under Mono.
         Me.Close()
     End Sub
 
@@ -96,11 +96,13 @@ Public Class frmReport
                 Dim filenameExtension As String = Nothing
                 Dim bytes As Byte() = ReportViewer1.LocalReport.Render("PDF", Nothing, mimeType, encoding, filenameExtension, streamids, warnings)
                 ' FileMode.Create overwrites an existing file of the same name.
-                Dim fs As New FileStream(savefile.FileName, FileMode.Create)
-                fs.Write(bytes, 0, bytes.Length)
-                fs.Close()
+                Using fs As New FileStream(savefile.FileName, FileMode.Create)
+                    fs.Write(bytes, 0, bytes.Length)
+                End Using
             End If
         Catch ex As Exception
+            Dim f As New frmVisualizzaMessaggio(1, My.Resources.Errore & ": " & ex.Message, Me.Location, Me.Size)
+            f.ShowDialog()
         End Try
     End Sub
 

@@ -168,17 +168,25 @@ Public Class ModuloTest
         Assert.Equal(ScrittureCfg(), m.Scritture())
     End Sub
 
-    <Fact>
-    Public Sub CaricaSenzaRisposta()
-        Using New Modulo("--indirizzo", "2")
+    <Theory>
+    <InlineData("--indirizzo", "2", 1)>
+    <InlineData("--reg", "80=30000", 2)>
+    Public Sub CaricaConErroreDiLettura(ByVal opzione As String, ByVal valore As String, ByVal quanti As Integer)
+        ' Nessuna risposta, o un fine scala d'uscita di 37.5 V che il campo non accetta (il secondo
+        ' messaggio è l'eccezione): errore di lettura, porta chiusa, pulsanti di nuovo attivi.
+        Using New Modulo(opzione, valore)
             Clic(f, "btnRicercaMan_Click")
             f.cmbModbusCom.SelectedItem = Modulo.Porta
             Clic(f, "btnModCfg_Click")
-            Assert.Equal({EasyZ109.My.Resources.ReadErr}, Messaggi(Sub() Clic(f, "btnLoadStrum_Click")))
+            Dim testi = Messaggi(Sub() Clic(f, "btnLoadStrum_Click"))
+            Assert.Equal(quanti, testi.Count)
+            Assert.Equal(EasyZ109.My.Resources.ReadErr, testi(0))
         End Using
         Assert.Equal(1, Stato())
         Assert.Equal("TabPage30", Pagina(f).Name)
         Assert.Equal(EasyZ109.My.Resources.StNonConnesso, f.txtStato.Text)
+        Assert.False(CType(Campo(f, "mCom"), EasyZ109.clsSeriale).Serial_isOpen())
+        Assert.True(f.btnLoadStrum.Enabled)
     End Sub
 
     <Fact>

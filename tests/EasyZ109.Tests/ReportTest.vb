@@ -108,6 +108,39 @@ Public Class ReportTest
     End Sub
 
     <Fact>
+    Public Sub PdfNonScrittoDaErrore()
+        ' La cartella scelta non esiste: il PDF non si scrive e il report lo dice.
+        Configura("Z109REG2", 2)
+        Dim nome As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString(), "report.pdf")
+        Dim testo As String = Nothing
+        Dim avviato As Boolean = False
+        Dim fine As Date = Now.AddSeconds(20)
+        ConTimer(Sub() Clic(f, "btnReport_Click"),
+                 Sub()
+                     Dim aperti As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList()
+                     Dim vista As EasyZ109.frmReport = aperti.OfType(Of EasyZ109.frmReport).FirstOrDefault()
+                     Dim msg As EasyZ109.frmVisualizzaMessaggio = aperti.OfType(Of EasyZ109.frmVisualizzaMessaggio).FirstOrDefault()
+                     Dim dialogo As Form = aperti.Find(Function(x) x IsNot f AndAlso x IsNot vista AndAlso x IsNot msg)
+                     If Now > fine Then
+                         aperti.ForEach(Sub(x) If x IsNot f Then x.Hide())
+                     ElseIf msg IsNot Nothing Then
+                         testo = msg.Controls("lblMessaggio").Text
+                         msg.DialogResult = DialogResult.OK
+                     ElseIf dialogo IsNot Nothing Then
+                         dialogo.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = nome
+                         CType(dialogo.AcceptButton, Button).PerformClick()
+                     ElseIf vista IsNot Nothing AndAlso testo IsNot Nothing Then
+                         Clic(vista, "btnOk_Click")
+                     ElseIf vista IsNot Nothing AndAlso Not avviato Then
+                         avviato = True
+                         vista.BeginInvoke(Sub() Clic(vista, "btnPDF_Click"))
+                     End If
+                 End Sub)
+        Assert.StartsWith(EasyZ109.My.Resources.Errore & ": ", testo)
+        Assert.False(IO.File.Exists(nome))
+    End Sub
+
+    <Fact>
     Public Sub DidascaliaNascostaDaRigaVuota()
         ' PT100 mostra i fili; NTC i due parametri NTC; nessuno dei due la linearizzazione d'uscita.
         For Each ingresso As Integer In {4, 18}
