@@ -2,7 +2,6 @@ Imports System.IO
 Imports System.IO.Ports
 
 Partial Public Class Procedura_guidata
-    Inherits System.Windows.Forms.Form
 
     Private Function ricercaOffline() As Boolean
         Dim cs(-1) As String

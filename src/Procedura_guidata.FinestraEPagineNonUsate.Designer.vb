@@ -1,5 +1,4 @@
 Partial Class Procedura_guidata
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents RichTextBox63 As System.Windows.Forms.RichTextBox
     Friend WithEvents TextBox12 As System.Windows.Forms.TextBox

@@ -1,5 +1,4 @@
 Partial Class Procedura_guidata
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Timer2 As System.Windows.Forms.Timer
     Friend WithEvents FileToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem

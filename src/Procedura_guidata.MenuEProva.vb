@@ -1,10 +1,8 @@
 Imports System.Threading
 Imports System.Globalization
 Imports System.IO
-Imports Controlli
 
 Partial Public Class Procedura_guidata
-    Inherits System.Windows.Forms.Form
 
     Dim mCom As New clsSeriale()
     Dim mRtu As New clsModbus()

@@ -1,7 +1,6 @@
 Imports System.IO.Ports
 
 Partial Public Class Procedura_guidata
-    Inherits System.Windows.Forms.Form
 
 #Region "Variabili"
     Dim tipo As tipoZ109 'E' il tipo di dispositivo attuale

@@ -1,5 +1,4 @@
 Partial Class Procedura_guidata
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents cmbInput As System.Windows.Forms.ComboBox

@@ -1,5 +1,4 @@
 Partial Class Procedura_guidata
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents ButtonTornaMenuCfg As System.Windows.Forms.Button
     Friend WithEvents Label44 As System.Windows.Forms.Label

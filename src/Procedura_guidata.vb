@@ -1,5 +1,4 @@
 Partial Public Class Procedura_guidata
-    Inherits System.Windows.Forms.Form
 
     Public Shared sezGenerale As String = "GENERAL"
     Public Shared sezHelp As String = "HELP-"
