@@ -562,17 +562,17 @@ Partial Public Class Procedura_guidata
         ' With output type index 1 the working copies are half the shown values. For example, an
         ' end scale of 20 gives 10 and 4 gives 2. Other types keep them unchanged.
         If cmbOutTipo.SelectedIndex = 1 Then
-            tmp_nudOutInizioScala = Convert.ToDouble(nudOutInizioScala.Value / 2)
-            tmp_numOutInf = Convert.ToDouble(numOutInf.Value / 2)
-            tmp_nudOutFineScala = Convert.ToDouble(nudOutFineScala.Value / 2)
-            tmp_numOutSup = Convert.ToDouble(numOutSup.Value / 2)
-            tmp_numOutFault = Convert.ToDouble(numOutFault.Value / 2)
+            tmp_nudOutInizioScala = nudOutInizioScala.Value / 2
+            tmp_numOutInf = numOutInf.Value / 2
+            tmp_nudOutFineScala = nudOutFineScala.Value / 2
+            tmp_numOutSup = numOutSup.Value / 2
+            tmp_numOutFault = numOutFault.Value / 2
         Else
-            tmp_nudOutInizioScala = Convert.ToDouble(nudOutInizioScala.Value)
-            tmp_numOutInf = Convert.ToDouble(numOutInf.Value)
-            tmp_nudOutFineScala = Convert.ToDouble(nudOutFineScala.Value)
-            tmp_numOutSup = Convert.ToDouble(numOutSup.Value)
-            tmp_numOutFault = Convert.ToDouble(numOutFault.Value)
+            tmp_nudOutInizioScala = nudOutInizioScala.Value
+            tmp_numOutInf = numOutInf.Value
+            tmp_nudOutFineScala = nudOutFineScala.Value
+            tmp_numOutSup = numOutSup.Value
+            tmp_numOutFault = numOutFault.Value
         End If
 
     End Sub

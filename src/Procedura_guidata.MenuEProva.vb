@@ -548,22 +548,20 @@ Partial Public Class Procedura_guidata
                 mCom.Serial_Close()
             End If
 
-            Dim VALIo(-1) As Int32
-
             pBarReading.Value = 0
 
-            Dim R(0) As Int32
+            Dim R() As Int32
             R = mRtu.Read_Holding_Registers(1, 1)
             pBarReading.Value = 20
 
 
-            Dim S(4) As Int32
+            Dim S() As Int32
             ' The code below indexes S up to 6, so the reply must hold at least 7 values.
             ' Otherwise the Catch ends the tick.
             S = mRtu.Read_Holding_Registers(9, 9)
             pBarReading.Value = 40
             'legge ultima configurazione
-            Dim U(1) As Int32
+            Dim U() As Int32
             U = mRtu.Read_Holding_Registers(21, 2)
 
             ' The low byte of the first value read from 21, minus one, gives the input type. A
@@ -802,7 +800,6 @@ Partial Public Class Procedura_guidata
             pBarReading.Value = 80
 
             Dim val() As Integer
-            ReDim val(-1)
 
             ' Register 1 is written only when the mode or relay choice has changed since the last
             ' write. oldAM and oldRele hold the values last sent.

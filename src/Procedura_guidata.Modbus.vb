@@ -38,16 +38,13 @@ Partial Public Class Procedura_guidata
         Try
             ' Closing first lets the port reopen with these settings.
             If mCom.Serial_isOpen Then mCom.Serial_Close()
-            Dim comSpeed As String = "9600"
-            Dim parita As System.IO.Ports.Parity = Parity.None
-            mCom.Serial_Open(Me.cmbModbusCom.Items(Me.cmbModbusCom.SelectedIndex), comSpeed, parita, 8, 1, 300, Handshake.None)
+            mCom.Serial_Open(Me.cmbModbusCom.Items(Me.cmbModbusCom.SelectedIndex), 9600, Parity.None, 8, StopBits.One, 300, Handshake.None)
             mRtu.Modbus_setSerial(mCom)
             mRtu.nRetry = 3
             mRtu.Address = 1  '1 until not supported broad address
             mRtu.Timeout = 1000
 
             Dim reply() As Int32 = New Integer() {}
-            Dim raw() As Byte = New Byte() {}
 
 
             Dim data(13) As Int32
@@ -168,12 +165,10 @@ Partial Public Class Procedura_guidata
 
                 reply = mRtu.Write_Single_Register(78 + pos, data(pos))
                 If reply.Length = 0 Then
-                    Dim ex As Exception = Nothing
-                    ' ex is Nothing here, so the error message carries no exception.
-                    sendModbusError(ex, sh)
+                    sendModbusError(Nothing, sh)
                     Return False
                 Else
-                    pBar1.Value = 7.142857142857143 * pos
+                    pBar1.Value = 100 / 14 * pos
                 End If
             Next
             pBar1.Value = 90
@@ -267,7 +262,7 @@ Partial Public Class Procedura_guidata
     Private Function receiveModbus() As Boolean
         Try
             If mCom.Serial_isOpen Then mCom.Serial_Close()
-            mCom.Serial_Open(Me.cmbModbusCom.Items(Me.cmbModbusCom.SelectedIndex), 9600, Parity.None, 8, 1, 300, Handshake.None)
+            mCom.Serial_Open(Me.cmbModbusCom.Items(Me.cmbModbusCom.SelectedIndex), 9600, Parity.None, 8, StopBits.One, 300, Handshake.None)
             mRtu.Modbus_setSerial(mCom)
             mRtu.nRetry = 3
             mRtu.Address = 1  '1 until not supported broad address
@@ -279,8 +274,6 @@ Partial Public Class Procedura_guidata
             pBar2.Value = 10
 
             mRtu.Timeout = 600
-            reply = New Integer(2) {}
-            raw = New Int32(2) {}
             ' Register 13 is read first, so a silent device fails before any field changes.
             raw = mRtu.Read_Holding_Registers(13, 1)
             If raw.Length = 0 Then

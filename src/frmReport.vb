@@ -20,7 +20,7 @@ Public Class frmReport
 #Region "Funzioni"
 
     ''' <summary>
-    ''' im must hold at least 14 images, or 12 when tipo is 5 (Modulo.Z109REGBP); the values of r
+    ''' im must hold at least 14 images, or 12 when tipo is Modulo.Z109REGBP; the values of r
     ''' are copied as the single report row.
     ''' </summary>
     Public Sub New(ByRef r As dsReport.DataTable1Row, ByRef im() As Object, ByVal w As String, ByRef tipo As Integer)
@@ -39,9 +39,9 @@ Public Class frmReport
         Dim streamImg(13) As MemoryStream
         Dim imgArr(13) As Object
         Dim img() As Byte
-        ' With tipo 5 only images 0 to 11 are stored, so slots 12 and 13 stay Nothing in the image
-        ' row.
-        If tipo <> 5 Then
+        ' With Z109REGBP only images 0 to 11 are stored, so slots 12 and 13 stay Nothing in the
+        ' image row.
+        If tipo <> Modulo.Z109REGBP Then
             For row = 0 To 13
                 streamImg(row) = New MemoryStream()
                 ' Each image reaches the report as raw BMP bytes.
