@@ -1,5 +1,5 @@
 ''' <summary>
-''' I lavori che parlano con il modulo, contro il modulo simulato (stubs/Z109Modulo): ricerca
+''' Le operazioni che parlano con il modulo, contro il modulo simulato (stubs/Z109Modulo): ricerca
 ''' automatica, connessione manuale, invio, caricamento, prova, invio fuori linea.
 ''' </summary>
 Public Class ModuloTest
