@@ -114,11 +114,7 @@ Partial Public Class Procedura_guidata
     ''' Integer division by 2^nr_bit, e.g. 0xABCD shifted by 4 gives 0xABC.
     ''' </summary>
     Private Function Right_Shift(ByVal valore As UInt32, ByVal nr_bit As Integer) As UInt32
-        Dim j As Long
-        Dim t As Double
-        t = Math.Pow(2, nr_bit)
-        j = valore \ t
-        Return j
+        Return valore \ Math.Pow(2, nr_bit)
     End Function
 
     ''' <summary>
@@ -126,11 +122,7 @@ Partial Public Class Procedura_guidata
     ''' instead of wrapping.
     ''' </summary>
     Private Function Left_Shift(ByVal valore As UInt32, ByVal nr_bit As Integer) As UInt32
-        Dim j As UInt32
-        Dim t As Double
-        t = Math.Pow(2, nr_bit)
-        j = valore * t
-        Return j
+        Return valore * Math.Pow(2, nr_bit)
     End Function
 
     Private Sub Procedura_guidata_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
